@@ -1,0 +1,16 @@
+Imports System.ComponentModel
+
+Public Class DesigntimeRegistryLicense
+  Inherits License
+
+  Public Overrides ReadOnly Property LicenseKey() As String
+    Get
+      Return ""
+    End Get
+  End Property
+
+  Public Overrides Sub Dispose()
+
+  End Sub
+
+End Class

@@ -1,0 +1,14 @@
+Imports Microsoft.VisualBasic.ApplicationServices
+
+Imports SharedUtility
+
+Partial Public Class MainForm
+
+    Inherits System.Windows.Forms.Form
+
+#Region " Windows フォーム デザイナで生成されたコード "
+
+
+#End Region
+
+End Class
