@@ -1,12 +1,12 @@
-Imports System.Data.OleDb
+Imports Microsoft.Data.Sqlite
 
 Public Class BaseDao
 
     ''' <summary>
     ''' Returns a new, unopened connection on each call, and the caller opens and disposes it.
     ''' </summary>
-    Protected Function getConnection() As OleDbConnection
-        Return New OleDbConnection(My.Settings.ConnectionString)
+    Protected Function getConnection() As SqliteConnection
+        Return New SqliteConnection(My.Settings.ConnectionString)
     End Function
 
     ''' <summary>

@@ -85,4 +85,28 @@ Partial Public Class MainForm
 
 #End Region
 
+#Region " Keyboard "
+
+    ''' <summary>
+    ''' Puts every 10-key button but the given one (all of them for Nothing) back to the first
+    ''' character of its line.
+    ''' </summary>
+    Private Sub ResetKeyRotation(ByVal exceptButton As MobileKeyboardButton)
+        For Each button As MobileKeyboardButton In New MobileKeyboardButton() {Me.btnHiraLineA, Me.btnHiraLineKa, Me.btnHiraLineSa, _
+                Me.btnHiraLineTa, Me.btnHiraLineNa, Me.btnHiraLineHa, Me.btnHiraLineMa, Me.btnHiraLineYa, Me.btnHiraLineRa, _
+                Me.btnHiraLineWa, Me.btnHiraKutouten}
+            If button IsNot exceptButton Then button.ResetRotation()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Gives the katakana of a hiragana character, any other character as it is.
+    ''' </summary>
+    Private Shared Function ToKatakana(ByVal character As Char) As Char
+        If character >= "ぁ"c AndAlso character <= "ゖ"c Then Return ChrW(AscW(character) + &H60)
+        Return character
+    End Function
+
+#End Region
+
 End Class

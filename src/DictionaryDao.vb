@@ -1,0 +1,7 @@
+''' <summary>
+''' Reads the dictionary of the prediction and the conversion.
+''' </summary>
+Public Class DictionaryDao
+    Inherits BaseDao
+
+End Class
