@@ -88,6 +88,205 @@ Partial Public Class MainForm
 #Region " Keyboard "
 
     ''' <summary>
+    ''' かな10キー: the first press inserts the first character of the key's line, each further
+    ''' press of the same key replaces it with the next one, round the line.
+    ''' </summary>
+    Private Sub btnHiraLine_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnHiraLineA.Click, btnHiraLineKa.Click, _
+            btnHiraLineSa.Click, btnHiraLineTa.Click, btnHiraLineNa.Click, btnHiraLineHa.Click, btnHiraLineMa.Click, _
+            btnHiraLineYa.Click, btnHiraLineRa.Click, btnHiraLineWa.Click, btnHiraKutouten.Click
+        Dim button As MobileKeyboardButton = DirectCast(sender, MobileKeyboardButton)
+        If Me.canRotate AndAlso button Is Me.lastClickedButton Then
+            button.Rotate()
+            Me.ReplaceCharacterBeforeCaret(Me.ToInputCharacter(button.CurrentCharacter))
+        Else
+            Me.ResetKeyRotation(Nothing)
+            Me.InputCharacter(Me.ToInputCharacter(button.CurrentCharacter))
+        End If
+        Me.lastClickedButton = button
+        Me.canRotate = True
+
+        Dim labels As KeyboardLabel() = {Me.lblHira1, Me.lblHira2, Me.lblHira3, Me.lblHira4, Me.lblHira5}
+        For i As Integer = 0 To labels.Length - 1
+            labels(i).Text = If(i < button.Characters.Length, button.Characters(i).ToString(), "")
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' ゛゜小: turns the character before the caret into its next form (か→が→か, は→ば→ぱ→は).
+    ''' </summary>
+    Private Sub btnHiraDakuten_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnHiraDakuten.Click, btnHiraCharConvert.Click
+        Dim position As Integer = Me.txtSpeechText.SelectionStart
+        Dim converted As Char
+        If position > 0 AndAlso Me.ConversionList.TryGetValue(Me.txtSpeechText.Text(position - 1), converted) Then
+            Me.ReplaceCharacterBeforeCaret(converted)
+        End If
+        Me.canRotate = False
+    End Sub
+
+    Private Sub btnHiraToKana_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnHiraToKana1.Click, btnHiraToKana2.Click
+        Me.isKatakana = Not Me.isKatakana
+        Me.canRotate = False
+    End Sub
+
+    Private Sub btnHira_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnHiraA.Click, btnHiraI.Click, btnHiraU.Click, _
+            btnHiraE.Click, btnHiraO.Click, btnHiraKa.Click, btnHiraKi.Click, btnHiraKu.Click, btnHiraKe.Click, btnHiraKo.Click, _
+            btnHiraSa.Click, btnHiraSi.Click, btnHiraSu.Click, btnHiraSe.Click, btnHiraSo.Click, btnHiraTa.Click, btnHiraTi.Click, _
+            btnHiraTu.Click, btnHiraTe.Click, btnHiraTo.Click, btnHiraNa.Click, btnHiraNi.Click, btnHiraNu.Click, btnHiraNe.Click, _
+            btnHiraNo.Click, btnHiraHa.Click, btnHiraHi.Click, btnHiraHu.Click, btnHiraHe.Click, btnHiraHo.Click, btnHiraMa.Click, _
+            btnHiraMi.Click, btnHiraMu.Click, btnHiraMe.Click, btnHiraMo.Click, btnHiraYa.Click, btnHiraYu.Click, btnHiraYo.Click, _
+            btnHiraRa.Click, btnHiraRi.Click, btnHiraRu.Click, btnHiraRe.Click, btnHiraRo.Click, btnHiraWa.Click, btnHiraWo.Click, _
+            btnHiraN.Click
+        Me.InputCharacter(Me.ToInputCharacter(DirectCast(sender, Button).Text(0)))
+    End Sub
+
+    Private Sub btnAlpha_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnA.Click, btnB.Click, btnC.Click, btnD.Click, _
+            btnE.Click, btnF.Click, btnG.Click, btnH.Click, btnI.Click, btnJ.Click, btnK.Click, btnL.Click, btnM.Click, btnN.Click, _
+            btnO.Click, btnP.Click, btnQ.Click, btnR.Click, btnS.Click, btnT.Click, btnU.Click, btnV.Click, btnW.Click, btnX.Click, _
+            btnY.Click, btnZ.Click
+        Dim letter As String = DirectCast(sender, Button).Text
+        If Me.rbtnAlphaSmall.Checked Then letter = letter.ToLower()
+        Me.InputCharacter(letter)
+    End Sub
+
+    Private Sub btnEnter_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnEnter1.Click, btnEnter3.Click, btnEnter4.Click
+        Me.InsertText(Environment.NewLine)
+        Me.SetReading("")
+    End Sub
+
+    Private Sub btnSpace_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSpace1.Click, btnSpace3.Click, btnSpace4.Click
+        Me.InsertText(" ")
+        Me.SetReading("")
+    End Sub
+
+    Private Sub btnLeft_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnLeft1.Click, btnLeft3.Click, btnLeft4.Click
+        Me.MoveCaret(Math.Max(Me.txtSpeechText.SelectionStart - 1, 0))
+    End Sub
+
+    Private Sub btnRight_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnRight1.Click, btnRight3.Click, btnRight4.Click
+        Me.MoveCaret(Math.Min(Me.txtSpeechText.SelectionStart + 1, Me.txtSpeechText.TextLength))
+    End Sub
+
+    Private Sub btnUp_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnUp1.Click, btnUp3.Click, btnUp4.Click
+        Me.MoveCaretByLine(-1)
+    End Sub
+
+    Private Sub btnDown_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnDown1.Click, btnDown3.Click, btnDown4.Click
+        Me.MoveCaretByLine(1)
+    End Sub
+
+    Private Sub btnBackSpace_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnBackSpace1.Click, btnBackSpace3.Click, btnBackSpace4.Click
+        If Me.txtSpeechText.SelectionLength = 0 AndAlso Me.txtSpeechText.SelectionStart > 0 Then
+            Me.txtSpeechText.Select(Me.txtSpeechText.SelectionStart - 1, 1)
+        End If
+        Me.InsertText("")
+        If Me.predictionInputReading <> "" Then
+            Me.SetReading(Me.predictionInputReading.Substring(0, Me.predictionInputReading.Length - 1))
+        End If
+    End Sub
+
+    Private Sub btnDelete_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnDelete1.Click, btnDelete3.Click, btnDelete4.Click
+        If Me.txtSpeechText.SelectionLength = 0 AndAlso Me.txtSpeechText.SelectionStart < Me.txtSpeechText.TextLength Then
+            Me.txtSpeechText.SelectionLength = 1
+        End If
+        Me.InsertText("")
+        Me.SetReading("")
+    End Sub
+
+    Private Sub btnEscape_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnEscape1.Click, btnEscape3.Click, btnEscape4.Click
+        Me.lsvPrediction.Items.Clear()
+        Me.SetReading("")
+        Me.ResetKeyboardInputPanel()
+    End Sub
+
+    ''' <summary>
+    ''' Copies the selection, or the whole text when nothing is selected.
+    ''' </summary>
+    Private Sub btnCopy_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCopy1.Click, btnCopy3.Click, btnCopy4.Click
+        Dim text As String = Me.txtSpeechText.SelectedText
+        If text = "" Then text = Me.txtSpeechText.Text
+        If text <> "" Then Clipboard.SetText(text)
+        Me.canRotate = False
+        Me.SetReading("")
+    End Sub
+
+    Private Sub btnClear_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClear.Click
+        Me.txtSpeechText.Clear()
+        Me.btnEscape_Click(sender, e)
+    End Sub
+
+    Private Sub btnClose_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClose.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Inserts a typed character at the caret and adds it to the reading of the prediction.
+    ''' </summary>
+    Private Sub InputCharacter(ByVal character As String)
+        Me.InsertText(character)
+        Me.SetReading(Me.predictionInputReading & character)
+    End Sub
+
+    ''' <summary>
+    ''' Inserts text at the caret, in place of the selection, and ends the rotation.
+    ''' </summary>
+    Private Sub InsertText(ByVal text As String)
+        Me.canRotate = False
+        Me.txtSpeechText.SelectedText = text
+    End Sub
+
+    ''' <summary>
+    ''' Replaces the character before the caret, in the text and at the end of the reading.
+    ''' </summary>
+    Private Sub ReplaceCharacterBeforeCaret(ByVal character As String)
+        Me.txtSpeechText.Select(Me.txtSpeechText.SelectionStart - 1, 1)
+        Me.txtSpeechText.SelectedText = character
+        If Me.predictionInputReading <> "" Then
+            Me.SetReading(Me.predictionInputReading.Substring(0, Me.predictionInputReading.Length - 1) & character)
+        End If
+    End Sub
+
+    Private Sub MoveCaret(ByVal position As Integer)
+        Me.canRotate = False
+        Me.txtSpeechText.Select(position, 0)
+        Me.txtSpeechText.ScrollToCaret()
+        Me.SetReading("")
+    End Sub
+
+    ''' <summary>
+    ''' Moves the caret to its column in the line above (-1) or below (1), or to the end of that
+    ''' line when it is shorter; on the first or last line it stays.
+    ''' </summary>
+    Private Sub MoveCaretByLine(ByVal direction As Integer)
+        Dim lines As String() = Me.txtSpeechText.Text.Split(ControlChars.Lf)
+        Dim position As Integer = Me.txtSpeechText.SelectionStart
+        Dim line As Integer = 0
+        Dim lineStart As Integer = 0
+        Do While position > lineStart + lines(line).Length
+            lineStart += lines(line).Length + 1
+            line += 1
+        Loop
+        Dim target As Integer = Math.Min(Math.Max(line + direction, 0), lines.Length - 1)
+        Dim targetStart As Integer = 0
+        For i As Integer = 0 To target - 1
+            targetStart += lines(i).Length + 1
+        Next
+        Me.MoveCaret(targetStart + Math.Min(position - lineStart, lines(target).TrimEnd(ControlChars.Cr).Length))
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the reading typed since the input was last settled.
+    ''' </summary>
+    Private Sub SetReading(ByVal reading As String)
+        Me.predictionInputReading = reading
+    End Sub
+
+    Private Function ToInputCharacter(ByVal character As Char) As String
+        If Me.isKatakana Then Return ToKatakana(character)
+        Return character
+    End Function
+
+
+    ''' <summary>
     ''' Puts every 10-key button but the given one (all of them for Nothing) back to the first
     ''' character of its line.
     ''' </summary>
