@@ -17,6 +17,8 @@ Partial Public Class MainForm
     <STAThread()> _
     Public Shared Sub Main()
         log4net.Config.BasicConfigurator.Configure()
+        ' |DataDirectory| of the connection string: the folder of the exe, as .NET Framework has it.
+        AppDomain.CurrentDomain.SetData("DataDirectory", AppDomain.CurrentDomain.BaseDirectory)
         Application.EnableVisualStyles()
         Dim form As MainForm
         Try
@@ -52,6 +54,9 @@ Partial Public Class MainForm
         If trial IsNot Nothing AndAlso Now > trial.InstalledDate.AddDays(TRIAL_DAYS) Then
             Throw New System.ComponentModel.LicenseException(GetType(MainForm), Me, "試用期間(" & TRIAL_DAYS & "日)が終了しました。")
         End If
+
+        Me.dictDao = New DictionaryDao()
+        Me.fixtxtList = New Dictionary(Of String, List(Of PredictionInfo))
     End Sub
 
     ''' <summary>

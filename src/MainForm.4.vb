@@ -9,6 +9,11 @@ Partial Public Class MainForm
 
 #Region " Declarations "
 
+    Private Shared ReadOnly logger As ILog = LogManager.GetLogger(GetType(MainForm))
+
+    '予測変換を行うか否か (入力設定)
+    Private usePrediction As Boolean = True
+
 #End Region
 
 #Region " Page Translation FreeSentence "
@@ -81,6 +86,98 @@ Partial Public Class MainForm
         ' Uppercase alphabet is the input mode the panel returns to after every reset.
         Me.rbtnAlphaLarge.Checked = True
 
+    End Sub
+
+#End Region
+
+#Region " Prediction "
+
+    Private Sub PredictionStartTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles PredictionStartTimer.Tick
+        Me.PredictionStartTimer.Stop()
+        Me.ShowPredictions()
+    End Sub
+
+    Private Sub btnPredictionConversion_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnPredictionConversion1.Click, _
+            btnPredictionConversion3.Click, btnPredictionConversion4.Click
+        Me.canRotate = False
+        Me.PredictionStartTimer.Stop()
+        Me.ShowPredictions()
+    End Sub
+
+    ''' <summary>
+    ''' Lists the entries whose Kana is the reading.
+    ''' </summary>
+    Private Sub btnDictionaryConversion_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnDictionaryConversion1.Click, _
+            btnDictionaryConversion3.Click, btnDictionaryConversion4.Click
+        Me.canRotate = False
+        Me.PredictionStartTimer.Stop()
+        Try
+            Me.ShowCandidates(If(Me.predictionInputReading = "", Nothing, Me.dictDao.GetConversions(Me.predictionInputReading)))
+        Catch ex As SpeechSupportException
+            Me.ShowError(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Lists the entries whose Kana starts with the reading, kept in fixtxtList by reading.
+    ''' </summary>
+    Private Sub ShowPredictions()
+        Dim predictions As List(Of PredictionInfo) = Nothing
+        Try
+            If Me.predictionInputReading <> "" AndAlso Not Me.fixtxtList.TryGetValue(Me.predictionInputReading, predictions) Then
+                predictions = Me.dictDao.GetPredictions(Me.predictionInputReading)
+                Me.fixtxtList.Add(Me.predictionInputReading, predictions)
+            End If
+            Me.ShowCandidates(predictions)
+        Catch ex As SpeechSupportException
+            Me.ShowError(ex)
+        End Try
+    End Sub
+
+    Private Sub ShowCandidates(ByVal candidates As List(Of PredictionInfo))
+        Me.lsvPrediction.Items.Clear()
+        If candidates Is Nothing Then Return
+        For Each candidate As PredictionInfo In candidates
+            Me.lsvPrediction.Items.Add(candidate.KanjiForLabel).Tag = candidate
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The chosen candidate takes the place of the reading before the caret.
+    ''' </summary>
+    Private Sub lsvPrediction_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles lsvPrediction.SelectedIndexChanged
+        If Me.lsvPrediction.SelectedItems.Count = 0 Then Return
+        Dim candidate As PredictionInfo = DirectCast(Me.lsvPrediction.SelectedItems(0).Tag, PredictionInfo)
+        Dim position As Integer = Me.txtSpeechText.SelectionStart
+        Dim length As Integer = Math.Min(Len(Me.predictionInputReading), position)
+        Me.txtSpeechText.Select(position - length, length)
+        Me.InsertText(candidate.Kanji)
+        Me.lsvPrediction.Items.Clear()
+        Me.SetReading("")
+    End Sub
+
+    Private Sub btnPredictionScrollUp_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnPredictionScrollUp.Click
+        SendMessage(Me.lsvPrediction.Handle, WM_VSCROLL, New IntPtr(SB_LINEUP), IntPtr.Zero)
+    End Sub
+
+    Private Sub btnPredictionScrollDown_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnPredictionScrollDown.Click
+        SendMessage(Me.lsvPrediction.Handle, WM_VSCROLL, New IntPtr(SB_LINEDOWN), IntPtr.Zero)
+    End Sub
+
+    Private Sub btnSpeechScrollUp_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSpeechScrollUp.Click
+        SendMessage(Me.txtSpeechText.Handle, WM_VSCROLL, New IntPtr(SB_LINEUP), IntPtr.Zero)
+    End Sub
+
+    Private Sub btnSpeechScrollDown_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSpeechScrollDown.Click
+        SendMessage(Me.txtSpeechText.Handle, WM_VSCROLL, New IntPtr(SB_LINEDOWN), IntPtr.Zero)
+    End Sub
+
+    ''' <summary>
+    ''' Shows a database failure to the user and logs it; the program goes on.
+    ''' </summary>
+    Private Sub ShowError(ByVal ex As SpeechSupportException)
+        logger.Error(ex.Message, ex)
+        MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 
 #End Region
@@ -274,10 +371,15 @@ Partial Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Keeps the reading typed since the input was last settled.
+    ''' Keeps the reading typed since the input was last settled and, while prediction is on,
+    ''' lists its predictions when the timer ticks.
     ''' </summary>
     Private Sub SetReading(ByVal reading As String)
         Me.predictionInputReading = reading
+        If Me.usePrediction Then
+            Me.PredictionStartTimer.Stop()
+            Me.PredictionStartTimer.Start()
+        End If
     End Sub
 
     Private Function ToInputCharacter(ByVal character As Char) As String

@@ -20,7 +20,6 @@ Public Class TestSetup
         folder = Path.Combine(Path.GetTempPath(), "SpeechSupport.Tests." & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Path.Combine(folder, "registry"))
         Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", Path.Combine(folder, "registry"))
-        AppDomain.CurrentDomain.SetData("DataDirectory", folder & Path.DirectorySeparatorChar)
         UseShippedDatabase()
         Install("0")
     End Sub
@@ -36,6 +35,7 @@ Public Class TestSetup
     Friend Shared Function UseShippedDatabase() As String
         Dim database As String = Path.Combine(folder, "SpeechSupport.db")
         File.Copy(Path.Combine(TestContext.CurrentContext.TestDirectory, "SpeechSupport.db"), database, True)
+        AppDomain.CurrentDomain.SetData("DataDirectory", folder & Path.DirectorySeparatorChar)
         Return database
     End Function
 
@@ -71,6 +71,18 @@ Public Class TestSetup
     Friend Shared Sub Click(ByVal control As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, New Object() {EventArgs.Empty})
     End Sub
+
+    ''' <summary>
+    ''' Lets the form's timers tick until the condition holds, for two seconds at most.
+    ''' </summary>
+    Friend Shared Function WaitFor(ByVal condition As Func(Of Boolean)) As Boolean
+        Dim deadline As DateTime = Now.AddSeconds(2)
+        Do Until condition() OrElse Now > deadline
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        Return condition()
+    End Function
 
     ''' <summary>
     ''' Runs the action while a timer hands each window that opens meanwhile to onWindow (by
