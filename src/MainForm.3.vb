@@ -55,6 +55,7 @@ Partial Public Class MainForm
             Throw New System.ComponentModel.LicenseException(GetType(MainForm), Me, "試用期間(" & TRIAL_DAYS & "日)が終了しました。")
         End If
 
+        Me.voice = New SpeechLib.SpVoice()
         Me.dictDao = New DictionaryDao()
         Me.fixtxtList = New Dictionary(Of String, List(Of PredictionInfo))
     End Sub

@@ -90,6 +90,77 @@ Partial Public Class MainForm
 
 #End Region
 
+#Region " Speech "
+
+    ''' <summary>
+    ''' Speaks the selection, or the whole text when nothing is selected.
+    ''' </summary>
+    Private Sub btnSpeechStart_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSpeechStart.Click
+        Dim text As String = Me.txtSpeechText.SelectedText
+        Me.speechStartPosition = Me.txtSpeechText.SelectionStart
+        If text = "" Then
+            text = Me.txtSpeechText.Text
+            Me.speechStartPosition = 0
+        End If
+        If text = "" Then Return
+        Me.historyText = text
+        Me.voice.Speak(text, SpeechLib.SpeechVoiceSpeakFlags.SVSFlagsAsync Or SpeechLib.SpeechVoiceSpeakFlags.SVSFPurgeBeforeSpeak)
+    End Sub
+
+    Private Sub btnSpeechPause_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSpeechPause.Click
+        If CStr(Me.btnSpeechPause.Tag) = BTN_SPEECH_PAUSE_TAG Then
+            Me.voice.Pause()
+            Me.SetPauseKey(BTN_SPEECH_RESUME_TAG)
+        Else
+            Me.voice.Resume()
+            Me.SetPauseKey(BTN_SPEECH_PAUSE_TAG)
+        End If
+    End Sub
+
+    Private Sub MainForm_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.F1 Then
+            Me.btnSpeechPause_Click(Me.btnSpeechPause, EventArgs.Empty)
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub btnSpeechStop_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSpeechStop.Click
+        Me.voice.Speak(String.Empty, SpeechLib.SpeechVoiceSpeakFlags.SVSFPurgeBeforeSpeak)
+    End Sub
+
+    Private Sub btnVoiceSetting_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnVoiceSetting.Click
+        Me.voice.DisplayUI(Me.Handle.ToInt32(), "音声設定", "EngineProperties")
+    End Sub
+
+    Private Sub voice_StartStream(ByVal StreamNumber As Integer, ByVal StreamPosition As Object) Handles voice.StartStream
+        Me.picSpeaking.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Selects the character being spoken.
+    ''' </summary>
+    Private Sub voice_Word(ByVal StreamNumber As Integer, ByVal StreamPosition As Object, ByVal CharacterPosition As Integer, ByVal Length As Integer) Handles voice.Word
+        Me.txtSpeechText.Select(Me.speechStartPosition + CharacterPosition, Length)
+    End Sub
+
+    ''' <summary>
+    ''' The speech ended, or was stopped or replaced: the voice goes on unpaused, and the caret
+    ''' goes after the spoken text.
+    ''' </summary>
+    Private Sub voice_EndStream(ByVal StreamNumber As Integer, ByVal StreamPosition As Object) Handles voice.EndStream
+        Me.picSpeaking.Visible = False
+        If CStr(Me.btnSpeechPause.Tag) = BTN_SPEECH_RESUME_TAG Then Me.voice.Resume()
+        Me.SetPauseKey(BTN_SPEECH_PAUSE_TAG)
+        Me.txtSpeechText.Select(Math.Min(Me.speechStartPosition + Len(Me.historyText), Me.txtSpeechText.TextLength), 0)
+    End Sub
+
+    Private Sub SetPauseKey(ByVal tag As String)
+        Me.btnSpeechPause.Tag = tag
+        Me.btnSpeechPause.Text = tag
+    End Sub
+
+#End Region
+
 #Region " Prediction "
 
     Private Sub PredictionStartTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles PredictionStartTimer.Tick
