@@ -161,6 +161,31 @@ Partial Public Class MainForm
 
 #End Region
 
+#Region " Setting "
+
+    ''' <summary>
+    ''' Opens the input settings with the current font sizes and prediction switch, and applies
+    ''' them on OK.
+    ''' </summary>
+    Private Sub btnInputSetting_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnInputSetting.Click
+        Using dialog As New SettingDialog()
+            dialog.SpeechTextFontSize = CInt(Me.txtSpeechText.Font.Size)
+            dialog.PredictionFontSize = CInt(Me.lsvPrediction.Font.Size)
+            dialog.UsePrediction = Me.usePrediction
+            If dialog.ShowDialog(Me) <> DialogResult.OK Then Return
+
+            Me.txtSpeechText.Font = New Font(Me.txtSpeechText.Font.FontFamily, dialog.SpeechTextFontSize)
+            Me.lsvPrediction.Font = New Font(Me.lsvPrediction.Font.FontFamily, dialog.PredictionFontSize)
+            ' Lays the text box out in its cell again: Mono shrinks it to one line on a new font.
+            Me.tlpSpeech.PerformLayout()
+            Me.usePrediction = dialog.UsePrediction
+            Me.tbcCharacterType.Visible = (dialog.Method = SettingDialog.InputMethod.SoftKeyboard)
+            If Not Me.tbcCharacterType.Visible Then Me.txtSpeechText.Focus()
+        End Using
+    End Sub
+
+#End Region
+
 #Region " Prediction "
 
     Private Sub PredictionStartTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles PredictionStartTimer.Tick
