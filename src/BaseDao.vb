@@ -23,4 +23,28 @@ Public Class BaseDao
         Return param
     End Function
 
+    ''' <summary>
+    ''' Runs the SQL with its parameters, given as name and value pairs, and hands each row that
+    ''' it reads to read. A database failure is thrown as a SpeechSupportException with the
+    ''' message.
+    ''' </summary>
+    Protected Sub Execute(ByVal message As String, ByVal sql As String, ByVal read As Action(Of SqliteDataReader), ByVal ParamArray parameters As Object())
+        Try
+            Using connection As SqliteConnection = Me.getConnection(), command As SqliteCommand = connection.CreateCommand()
+                connection.Open()
+                command.CommandText = sql
+                For i As Integer = 0 To parameters.Length - 1 Step 2
+                    command.Parameters.AddWithValue(CStr(parameters(i)), parameters(i + 1))
+                Next
+                Using reader As SqliteDataReader = command.ExecuteReader()
+                    Do While reader.Read()
+                        read(reader)
+                    Loop
+                End Using
+            End Using
+        Catch ex As SqliteException
+            Throw New SpeechSupportException(message, ex)
+        End Try
+    End Sub
+
 End Class

@@ -1,5 +1,3 @@
-Imports Microsoft.Data.Sqlite
-
 ''' <summary>
 ''' Reads the dictionary of the prediction and the conversion.
 ''' </summary>
@@ -23,20 +21,9 @@ Public Class DictionaryDao
 
     Private Function Find(ByVal sql As String, ByVal reading As String) As List(Of PredictionInfo)
         Dim entries As New List(Of PredictionInfo)
-        Try
-            Using connection As SqliteConnection = Me.getConnection(), command As SqliteCommand = connection.CreateCommand()
-                connection.Open()
-                command.CommandText = sql
-                command.Parameters.AddWithValue("@reading", reading)
-                Using reader As SqliteDataReader = command.ExecuteReader()
-                    Do While reader.Read()
-                        entries.Add(New PredictionInfo(reader.GetInt32(0), reader.GetString(1), reader.GetString(2)))
-                    Loop
-                End Using
-            End Using
-        Catch ex As SqliteException
-            Throw New SpeechSupportException("辞書を読み込めませんでした。", ex)
-        End Try
+        Me.Execute("辞書を読み込めませんでした。", sql, _
+                   Sub(reader) entries.Add(New PredictionInfo(reader.GetInt32(0), reader.GetString(1), reader.GetString(2))), _
+                   "@reading", reading)
         Return entries
     End Function
 

@@ -58,6 +58,9 @@ Partial Public Class MainForm
         Me.voice = New SpeechLib.SpVoice()
         Me.dictDao = New DictionaryDao()
         Me.fixtxtList = New Dictionary(Of String, List(Of PredictionInfo))
+        Me.sentDao = New SentenceDao()
+        Me.ShowFreeSentences()
+        Me.ShowScenes()
     End Sub
 
     ''' <summary>

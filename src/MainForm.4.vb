@@ -14,6 +14,8 @@ Partial Public Class MainForm
     '予測変換を行うか否か (入力設定)
     Private usePrediction As Boolean = True
 
+    Private Const NO_FREE_SENTENCE_MESSAGE As String = "フリー文を選んでください。"
+
 #End Region
 
 #Region " Page Translation FreeSentence "
@@ -61,6 +63,95 @@ Partial Public Class MainForm
         ' a sentence number.
         Return -1
     End Function
+
+    ''' <summary>
+    ''' Shows the saved sentences on the slots' buttons and menu items.
+    ''' </summary>
+    Private Sub ShowFreeSentences()
+        Try
+            For Each slot As KeyValuePair(Of Integer, String) In Me.sentDao.GetFreeSentences()
+                Me.FlowLayoutPanel2.Controls("rdoFreeSentence" & slot.Key).Text = slot.Key & ": " & slot.Value
+                Me.cmsSaveCategory.Items("tsmiFreeSentence" & slot.Key).Text = slot.Key & ": " & slot.Value
+            Next
+        Catch ex As SpeechSupportException
+            Me.ShowError(ex)
+        End Try
+    End Sub
+
+    Private Sub btnRecord_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnRecord.Click
+        Me.cmsSaveCategory.Show(Me.btnRecord, New Point(0, Me.btnRecord.Height))
+    End Sub
+
+    ''' <summary>
+    ''' Saves the text into the slot of the chosen menu item.
+    ''' </summary>
+    Private Sub tsmiFreeSentence_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmiFreeSentence1.Click, _
+            tsmiFreeSentence2.Click, tsmiFreeSentence3.Click, tsmiFreeSentence4.Click, tsmiFreeSentence5.Click, _
+            tsmiFreeSentence6.Click, tsmiFreeSentence7.Click, tsmiFreeSentence8.Click, tsmiFreeSentence9.Click, _
+            tsmiFreeSentence10.Click, tsmiFreeSentence11.Click, tsmiFreeSentence12.Click, tsmiFreeSentence13.Click, _
+            tsmiFreeSentence14.Click, tsmiFreeSentence15.Click
+        If Me.txtSpeechText.Text = "" Then
+            MessageBox.Show("登録する文章がありません。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return
+        End If
+        Try
+            Me.sentDao.SaveFreeSentence(Me.cmsSaveCategory.Items.IndexOf(DirectCast(sender, ToolStripItem)) + 1, Me.txtSpeechText.Text)
+        Catch ex As SpeechSupportException
+            Me.ShowError(ex)
+        End Try
+        Me.ShowFreeSentences()
+    End Sub
+
+    ''' <summary>
+    ''' Puts the selected free sentence into the text box.
+    ''' </summary>
+    Private Sub btnEditFreeSentence_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnEditFreeSentence.Click
+        Dim kind As Integer = Me.GetSelectedFreeSentenceKind()
+        If kind = -1 Then
+            MessageBox.Show(NO_FREE_SENTENCE_MESSAGE, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return
+        End If
+        Try
+            Me.txtSpeechText.Text = Me.sentDao.GetFreeSentences()(kind)
+            Me.MoveCaret(Me.txtSpeechText.TextLength)
+        Catch ex As SpeechSupportException
+            Me.ShowError(ex)
+        End Try
+    End Sub
+
+    Private Sub btnUnrecord_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnUnrecord.Click
+        Dim kind As Integer = Me.GetSelectedFreeSentenceKind()
+        If kind = -1 Then
+            MessageBox.Show(NO_FREE_SENTENCE_MESSAGE, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return
+        End If
+        Try
+            Me.sentDao.DeleteFreeSentence(kind)
+        Catch ex As SpeechSupportException
+            Me.ShowError(ex)
+        End Try
+        Me.ShowFreeSentences()
+    End Sub
+
+    Private Sub ShowScenes()
+        Try
+            For Each scene As String In Me.sentDao.GetScenes()
+                Me.lsvScene.Items.Add(scene)
+            Next
+        Catch ex As SpeechSupportException
+            Me.ShowError(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The chosen scene phrase goes in at the caret.
+    ''' </summary>
+    Private Sub lsvScene_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles lsvScene.SelectedIndexChanged
+        If Me.lsvScene.SelectedItems.Count = 0 Then Return
+        Me.InsertText(Me.lsvScene.SelectedItems(0).Text)
+        Me.SetReading("")
+        Me.lsvScene.SelectedItems.Clear()
+    End Sub
 
     ''' <summary>
     ''' Reset KeyboardInputPanel

@@ -83,6 +83,7 @@ Public Class PredictionTests
     <Test()> _
     Public Sub AMissingDatabaseIsShownAndTheFormStaysOpen()
         IO.File.Delete(Me.database)
+        SqliteConnection.ClearAllPools()
         Dim messages As List(Of String) = RunClosingWindows(Sub() Press(form.btnHiraLineKa, form.btnDictionaryConversion1))
         Assert.That(messages, [Is].EqualTo(New String() {"辞書を読み込めませんでした。"}))
         Assert.That(form.Visible, [Is].True)

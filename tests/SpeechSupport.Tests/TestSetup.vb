@@ -34,6 +34,7 @@ Public Class TestSetup
     ''' </summary>
     Friend Shared Function UseShippedDatabase() As String
         Dim database As String = Path.Combine(folder, "SpeechSupport.db")
+        Microsoft.Data.Sqlite.SqliteConnection.ClearAllPools()
         File.Copy(Path.Combine(TestContext.CurrentContext.TestDirectory, "SpeechSupport.db"), database, True)
         AppDomain.CurrentDomain.SetData("DataDirectory", folder & Path.DirectorySeparatorChar)
         Return database
