@@ -279,6 +279,14 @@ Partial Public Class MainForm
 
 #Region " Prediction "
 
+    ''' <summary>
+    ''' The reading of the text that the IME settled: kept, and predicted from.
+    ''' </summary>
+    Private Sub txtSpeechText_ResultReading(ByVal sender As Object, ByVal reading As String) Handles txtSpeechText.ResultReading
+        Me.imeInputText = reading
+        Me.SetReading(Me.imeInputText)
+    End Sub
+
     Private Sub PredictionStartTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles PredictionStartTimer.Tick
         Me.PredictionStartTimer.Stop()
         Me.ShowPredictions()

@@ -50,6 +50,14 @@ Public Class PredictionTests
         Assert.That(Candidates(), [Is].Empty)
     End Sub
 
+    ' Job 15: the reading that the IME settles is predicted from as a typed one.
+    <Test()> _
+    Public Sub ReadingFromTheImeListsItsWords()
+        form.txtSpeechText.OnResultReading("くすり")
+        Assert.That(WaitFor(Function() form.lsvPrediction.Items.Count > 0), [Is].True)
+        Assert.That(Candidates(), [Is].EqualTo(New String() {"薬"}))
+    End Sub
+
     ' Job 8: the dictionary key lists the exact readings only.
     <Test()> _
     Public Sub DictionaryConversionListsTheExactReadingOnly()
