@@ -14,8 +14,6 @@ Partial Public Class MainForm
     '予測変換を行うか否か (入力設定)
     Private usePrediction As Boolean = True
 
-    Private Const NO_FREE_SENTENCE_MESSAGE As String = "フリー文を選んでください。"
-
 #End Region
 
 #Region " Page Translation FreeSentence "
@@ -106,31 +104,32 @@ Partial Public Class MainForm
     ''' Puts the selected free sentence into the text box.
     ''' </summary>
     Private Sub btnEditFreeSentence_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnEditFreeSentence.Click
-        Dim kind As Integer = Me.GetSelectedFreeSentenceKind()
-        If kind = -1 Then
-            MessageBox.Show(NO_FREE_SENTENCE_MESSAGE, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
-            Return
-        End If
-        Try
-            Me.txtSpeechText.Text = Me.sentDao.GetFreeSentences()(kind)
-            Me.MoveCaret(Me.txtSpeechText.TextLength)
-        Catch ex As SpeechSupportException
-            Me.ShowError(ex)
-        End Try
+        Me.WithSelectedFreeSentence( _
+            Sub(kind)
+                Me.txtSpeechText.Text = Me.sentDao.GetFreeSentences()(kind)
+                Me.MoveCaret(Me.txtSpeechText.TextLength)
+            End Sub)
     End Sub
 
     Private Sub btnUnrecord_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnUnrecord.Click
+        Me.WithSelectedFreeSentence(AddressOf Me.sentDao.DeleteFreeSentence)
+        Me.ShowFreeSentences()
+    End Sub
+
+    ''' <summary>
+    ''' Hands the kind of the selected free sentence to the action, or asks the user to select one.
+    ''' </summary>
+    Private Sub WithSelectedFreeSentence(ByVal action As Action(Of Integer))
         Dim kind As Integer = Me.GetSelectedFreeSentenceKind()
         If kind = -1 Then
-            MessageBox.Show(NO_FREE_SENTENCE_MESSAGE, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show("フリー文を選んでください。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return
         End If
         Try
-            Me.sentDao.DeleteFreeSentence(kind)
+            action(kind)
         Catch ex As SpeechSupportException
             Me.ShowError(ex)
         End Try
-        Me.ShowFreeSentences()
     End Sub
 
     Private Sub ShowScenes()

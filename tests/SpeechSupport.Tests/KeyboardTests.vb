@@ -1,25 +1,7 @@
 Imports SpeechSupport.Tests.TestSetup
 
 Public Class KeyboardTests
-
-    Private form As MainForm
-
-    <SetUp()> _
-    Public Sub OpenForm()
-        Me.form = New MainForm()
-        Me.form.Show()
-    End Sub
-
-    <TearDown()> _
-    Public Sub CloseForm()
-        Me.form.Dispose()
-    End Sub
-
-    Private Sub Press(ByVal ParamArray keys As Control())
-        For Each key As Control In keys
-            Click(key)
-        Next
-    End Sub
+    Inherits MainFormTest
 
     ' Job 3: the 10-key rotates through its line, ゛ converts, and another key starts anew.
     <Test()> _

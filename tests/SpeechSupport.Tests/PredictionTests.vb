@@ -2,27 +2,7 @@ Imports Microsoft.Data.Sqlite
 Imports SpeechSupport.Tests.TestSetup
 
 Public Class PredictionTests
-
-    Private form As MainForm
-    Private database As String
-
-    <SetUp()> _
-    Public Sub OpenForm()
-        Me.database = UseShippedDatabase()
-        Me.form = New MainForm()
-        Me.form.Show()
-    End Sub
-
-    <TearDown()> _
-    Public Sub CloseForm()
-        Me.form.Dispose()
-    End Sub
-
-    Private Sub Press(ByVal ParamArray keys As Control())
-        For Each key As Control In keys
-            Click(key)
-        Next
-    End Sub
+    Inherits MainFormTest
 
     Private Function Candidates() As String()
         Return Me.form.lsvPrediction.Items.Cast(Of ListViewItem)().Select(Function(item) item.Text).ToArray()

@@ -1,20 +1,7 @@
 Imports SpeechSupport.Tests.TestSetup
 
 Public Class SentenceTests
-
-    Private form As MainForm
-
-    <SetUp()> _
-    Public Sub OpenForm()
-        UseShippedDatabase()
-        Me.form = New MainForm()
-        Me.form.Show()
-    End Sub
-
-    <TearDown()> _
-    Public Sub CloseForm()
-        Me.form.Dispose()
-    End Sub
+    Inherits MainFormTest
 
     ' Job 13: a sentence saved into a slot shows there, loads back, goes with delete, and the
     ' database keeps each change.

@@ -1,20 +1,7 @@
 Imports SpeechSupport.Tests.TestSetup
 
 Public Class SettingTests
-
-    Private form As MainForm
-
-    <SetUp()> _
-    Public Sub OpenForm()
-        UseShippedDatabase()
-        Me.form = New MainForm()
-        Me.form.Show()
-    End Sub
-
-    <TearDown()> _
-    Public Sub CloseForm()
-        Me.form.Dispose()
-    End Sub
+    Inherits MainFormTest
 
     ''' <summary>
     ''' Opens the dialog, records what it shows, lets change it, and closes it with OK or Cancel.

@@ -3,24 +3,21 @@ Imports System.Reflection
 Imports SpeechSupport.Tests.TestSetup
 
 Public Class SpeechTests
+    Inherits MainFormTest
 
-    Private form As MainForm
     Private spoken As StringWriter
     Private console As TextWriter
 
     <SetUp()> _
-    Public Sub OpenForm()
-        Me.form = New MainForm()
-        Me.form.Show()
+    Public Sub CaptureTheVoice()
         Me.console = System.Console.Out
         Me.spoken = New StringWriter()
         System.Console.SetOut(Me.spoken)
     End Sub
 
     <TearDown()> _
-    Public Sub CloseForm()
+    Public Sub ReleaseTheVoice()
         System.Console.SetOut(Me.console)
-        Me.form.Dispose()
     End Sub
 
     ' Job 10: the text goes to the voice, and the picture shows while it speaks.

@@ -111,3 +111,32 @@ Public Class TestSetup
     End Function
 
 End Class
+
+''' <summary>
+''' A test of the main window: each test gets a new one, shown, on a copy of the shipped
+''' database.
+''' </summary>
+Public MustInherit Class MainFormTest
+
+    Protected form As MainForm
+    Protected database As String
+
+    <SetUp()> _
+    Public Sub OpenForm()
+        Me.database = TestSetup.UseShippedDatabase()
+        Me.form = New MainForm()
+        Me.form.Show()
+    End Sub
+
+    <TearDown()> _
+    Public Sub CloseForm()
+        Me.form.Dispose()
+    End Sub
+
+    Protected Sub Press(ByVal ParamArray keys As Control())
+        For Each key As Control In keys
+            TestSetup.Click(key)
+        Next
+    End Sub
+
+End Class
