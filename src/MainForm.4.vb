@@ -186,6 +186,7 @@ Partial Public Class MainForm
     ''' Speaks the selection, or the whole text when nothing is selected.
     ''' </summary>
     Private Sub btnSpeechStart_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSpeechStart.Click
+        Me.canRotate = False
         Dim text As String = Me.txtSpeechText.SelectedText
         Me.speechStartPosition = Me.txtSpeechText.SelectionStart
         If text = "" Then
