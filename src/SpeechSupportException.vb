@@ -21,7 +21,7 @@ Public Class SpeechSupportException
     End Sub
 
     Public Sub New(format As String, arg0 As Object, args As Object())
-        MyBase.New(String.Format(format, arg0, args))
+        MyBase.New(String.Format(format, {arg0}.Concat(args).ToArray()))
     End Sub
 
     Public Sub New(message As String, inner As Exception)
@@ -37,7 +37,7 @@ Public Class SpeechSupportException
     End Sub
 
     Public Sub New(format As String, arg0 As Object, args As Object(), sender As Object)
-        MyBase.New(EnclosureSenderInfo(sender, String.Format(format, arg0, args)))
+        MyBase.New(EnclosureSenderInfo(sender, String.Format(format, {arg0}.Concat(args).ToArray())))
     End Sub
 
     Public Sub New(ByVal message As String, ByVal inner As Exception, sender As Object)
@@ -54,7 +54,7 @@ Public Class SpeechSupportException
     End Sub
 
     Public Sub New(format As String, arg0 As Object, args As Object(), sender As Object, sendMailFlg As Boolean)
-        MyBase.New(EnclosureSenderInfo(sender, String.Format(format, arg0, args)))
+        MyBase.New(EnclosureSenderInfo(sender, String.Format(format, {arg0}.Concat(args).ToArray())))
         _sendMailFlg = sendMailFlg
     End Sub
 

@@ -77,4 +77,12 @@ Public Class PredictionTests
         Assert.That(form.Visible, [Is].True)
     End Sub
 
+    <Test()> _
+    Public Sub AFormattedErrorMessageTakesEveryArgument()
+        Dim args As Object() = {"b", "c"}
+        Assert.That(New SpeechSupportException("{0}{1}{2}", "a", args).Message, [Is].EqualTo("abc"))
+        Assert.That(New SpeechSupportException("{0}{1}{2}", "a", args, Me).Message, [Is].EqualTo("abc"))
+        Assert.That(New SpeechSupportException("{0}{1}{2}", "a", args, Me, True).Message, [Is].EqualTo("abc"))
+    End Sub
+
 End Class
