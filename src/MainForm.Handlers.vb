@@ -1,8 +1,6 @@
 Imports log4net
 Imports System.Security.Permissions
 Imports System.Windows.Forms
-Imports SpeechSupport.SharedModule.Menu.Settings
-Imports SpeechSupport.SharedModule.Menu.Settings.MobileKeyboard
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 

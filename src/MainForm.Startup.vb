@@ -1,7 +1,5 @@
 Imports Microsoft.VisualBasic.ApplicationServices
 
-Imports SharedUtility
-
 Partial Public Class MainForm
 
     Inherits System.Windows.Forms.Form
