@@ -198,9 +198,9 @@ Partial Public Class MainForm
     ''' to the code. The line, page, top and bottom codes need only the low word.
     ''' </summary>
     Private Const SB_THUMBPOSITION As UInt32 = 4       'つまみが移動した場合、おそらく移動後の位置をアプリケーションに通知する
-    Private Const SB_THUMTRACK As UInt32 = 5
+    Private Const SB_THUMBTRACK As UInt32 = 5
     Private Const SB_TOP As UInt32 = 6
-    Private Const SB_BOTTMOM As UInt32 = 7
+    Private Const SB_BOTTOM As UInt32 = 7
     Private Const SB_ENDSCROLL As UInt32 = 8
 
     Private Const TRIAL_DAYS As Integer = 30
