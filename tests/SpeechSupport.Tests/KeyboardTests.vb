@@ -3,7 +3,7 @@ Imports SpeechSupport.Tests.TestSetup
 Public Class KeyboardTests
     Inherits MainFormTest
 
-    ' Job 3: the 10-key rotates through its line, ゛ converts, and another key starts anew.
+    ' The 10-key rotates through its line, ゛ converts, and another key starts anew.
     <Test()> _
     Public Sub TenKeyRotatesThroughItsLine()
         Press(form.btnHiraLineKa, form.btnHiraLineKa, form.btnHiraLineKa)
@@ -43,21 +43,21 @@ Public Class KeyboardTests
         Assert.That(form.txtSpeechText.Text, [Is].EqualTo("ッた"))
     End Sub
 
-    ' Job 4: the 50-on keys insert their kana, katakana while it is on.
+    ' The 50-on keys insert their kana, katakana while it is on.
     <Test()> _
     Public Sub FiftyOnKeysInsertTheirKana()
         Press(form.btnHiraKo, form.btnHiraCharConvert, form.btnHiraToKana2, form.btnHiraA, form.btnHiraCharConvert)
         Assert.That(form.txtSpeechText.Text, [Is].EqualTo("ごァ"))
     End Sub
 
-    ' Job 5: letters in the chosen case.
+    ' Letters in the chosen case.
     <Test()> _
     Public Sub AlphabetKeysInsertTheirLetterInTheChosenCase()
         Press(form.btnA, form.rbtnAlphaSmall, form.btnA, form.btnB)
         Assert.That(form.txtSpeechText.Text, [Is].EqualTo("Aab"))
     End Sub
 
-    ' Job 6: the editing keys.
+    ' The editing keys.
     <Test()> _
     Public Sub EditingKeysEditTheTextAtTheCaret()
         Press(form.btnHiraA, form.btnHiraI, form.btnHiraU, form.btnEnter3, form.btnHiraE)

@@ -6,7 +6,7 @@ Public Class LicenceTests
         Return TestSetup.RunClosingWindows(AddressOf MainForm.Main)
     End Function
 
-    ' Job 1: the start opens the main window behind a product or live trial licence only.
+    ' The start opens the main window behind a product or live trial licence only.
     <Test()> _
     Public Sub StartOpensTheMainWindowBehindALiveLicenceOnly()
         Try
@@ -32,7 +32,7 @@ Public Class LicenceTests
         Return New RegistryLicenseProvider().GetLicense(LicenseManager.CurrentContext, GetType(MainForm), Nothing, True)
     End Function
 
-    ' Job 2: the installer writes a trial or product licence that the provider reads back, a
+    ' The installer writes a trial or product licence that the provider reads back, a
     ' trial install keeps an earlier licence, and uninstall removes it.
     <Test()> _
     Public Sub InstallerWritesTheLicenceThatTheProviderReads()

@@ -16,7 +16,7 @@ Public Class PredictionTests
         End Using
     End Sub
 
-    ' Job 7: typing a reading lists its words when the timer ticks, and a chosen word takes the
+    ' Typing a reading lists its words when the timer ticks, and a chosen word takes the
     ' place of the reading.
     <Test()> _
     Public Sub TypedReadingListsItsWordsAndAChosenOneReplacesIt()
@@ -30,7 +30,7 @@ Public Class PredictionTests
         Assert.That(Candidates(), [Is].Empty)
     End Sub
 
-    ' Job 15: the reading that the IME settles is predicted from as a typed one.
+    ' The reading that the IME settles is predicted from as a typed one.
     <Test()> _
     Public Sub ReadingFromTheImeListsItsWords()
         form.txtSpeechText.OnResultReading("くすり")
@@ -38,7 +38,7 @@ Public Class PredictionTests
         Assert.That(Candidates(), [Is].EqualTo(New String() {"薬"}))
     End Sub
 
-    ' Job 8: the dictionary key lists the exact readings only.
+    ' The dictionary key lists the exact readings only.
     <Test()> _
     Public Sub DictionaryConversionListsTheExactReadingOnly()
         Press(form.btnHiraA, form.btnHiraI, form.btnPredictionConversion3)
@@ -67,7 +67,7 @@ Public Class PredictionTests
         Assert.That(Candidates(), [Is].EqualTo(New String() {"家族", "紙", "髪", "看護師"}))
     End Sub
 
-    ' Job 16: a database failure is shown as its message and the program goes on.
+    ' A database failure is shown as its message and the program goes on.
     <Test()> _
     Public Sub AMissingDatabaseIsShownAndTheFormStaysOpen()
         IO.File.Delete(Me.database)

@@ -3,7 +3,7 @@ Imports SpeechSupport.Tests.TestSetup
 Public Class SentenceTests
     Inherits MainFormTest
 
-    ' Job 13: a sentence saved into a slot shows there, loads back, goes with delete, and the
+    ' A sentence saved into a slot shows there, loads back, goes with delete, and the
     ' database keeps each change.
     <Test()> _
     Public Sub FreeSentenceIsSavedLoadedAndDeleted()
@@ -41,7 +41,7 @@ Public Class SentenceTests
         Assert.That(form.txtSpeechText.Text, [Is].Empty)
     End Sub
 
-    ' Job 14: a scene phrase goes in at the caret.
+    ' A scene phrase goes in at the caret.
     <Test()> _
     Public Sub ScenePhraseIsInsertedAtTheCaret()
         Assert.That(form.lsvScene.Items(2).Text, [Is].EqualTo("トイレに行きたいです。"))

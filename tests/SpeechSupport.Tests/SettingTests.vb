@@ -18,7 +18,7 @@ Public Class SettingTests
         Return shown
     End Function
 
-    ' Job 12: OK applies the sizes and the prediction switch, Cancel leaves them alone.
+    ' OK applies the sizes and the prediction switch, Cancel leaves them alone.
     <Test()> _
     Public Sub OkAppliesTheSettingsAndCancelLeavesThemAlone()
         Dim change As Action(Of SettingDialog) = _

@@ -20,7 +20,7 @@ Public Class SpeechTests
         System.Console.SetOut(Me.console)
     End Sub
 
-    ' Job 10: the text goes to the voice, and the picture shows while it speaks.
+    ' The text goes to the voice, and the picture shows while it speaks.
     <Test()> _
     Public Sub SpeakingHandsTheTextToTheVoiceAndShowsThePicture()
         form.txtSpeechText.Text = "こんにちは"
@@ -71,7 +71,7 @@ Public Class SpeechTests
         Assert.That(spoken.ToString(), [Is].Empty)
     End Sub
 
-    ' Job 11: the voice's own settings.
+    ' The voice's own settings.
     <Test()> _
     Public Sub VoiceSettingOpensTheVoicesOwnSettings()
         Click(form.btnVoiceSetting)
